@@ -114,6 +114,8 @@ Public Class JobTests
                 Wait(Function() seen.Count = 1 AndAlso g.Parameterku1.ProgressBar1.Value > 0)
                 Assert.Empty(g.Controls.OfType(Of hatiku))
                 Assert.InRange(g.Parameterku1.ProgressBar1.Value, 30, 40)
+                Wait(Function() g.Parameterku1.ProgressBar1.Value < 35)
+                Assert.Single(seen)
                 g.Parameterku1.ProgressBar1.Value = 1
                 Wait(Function() seen.Count = 2)
                 Assert.Equal({"CONTINUE?", "GAME OVER"}, seen)
@@ -130,6 +132,7 @@ Public Class JobTests
                 g.Controls.AddRange({caught, missed})
                 g.Timer2.Start()
                 Wait(Function() caught.Top >= 20 AndAlso missed.Parent Is Nothing)
+                Assert.InRange(missed.Top, 801, 810)
                 caught.Button1.PerformClick()
                 Assert.Equal(20, g.Expku1.ProgressBar1.Value)
                 Assert.True(caught.IsDisposed)

@@ -20,7 +20,7 @@ Module Play
                 AddHandler start.Tick,
                     Sub()
                         start.Dispose()
-                        Dim w = Window
+                        Dim w = My.MyProject.Application.ApplicationContext.MainForm
                         Try
                             steps()
                         Catch ex As Exception
@@ -90,8 +90,9 @@ Module Play
 
     ''' <summary>Gives experience as Feed and Bonus do, through Form1, until the level is reached.</summary>
     Sub LevelTo(game As latarku, level As Integer)
-        While CInt(game.Label3.Text) < level
+        For feeds = 1 To 200
+            If CInt(game.Label3.Text) >= level Then Return
             Window.tambahexp()
-        End While
+        Next
     End Sub
 End Module
