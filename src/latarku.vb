@@ -30,7 +30,7 @@ Public Class latarku
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Call tambahexp()
-        Parameterku1.ProgressBar1.Value += 40
+        Parameterku1.tambah()
 
     End Sub
 
@@ -126,7 +126,7 @@ Public Class latarku
                 .Top += 10
             End With
             If Me.Controls.OfType(Of Bonus).ElementAt(i).Top > 800 Then
-                Me.Controls.Remove(Me.Controls.OfType(Of Bonus).ElementAt(i))
+                Me.Controls.OfType(Of Bonus).ElementAt(i).Dispose()
             End If
         Next
     End Sub

@@ -60,8 +60,11 @@ Public Class JobTests
                     Assert.Equal(If(i < 5, 20 * i, 0), g.Expku1.ProgressBar1.Value)
                 Next
                 Assert.Equal("2", g.Label3.Text)
-                ' Above 60 the button is disabled again.
-                g.Parameterku1.ProgressBar1.Value = 90
+                ' Two clicks before the next tick: the second stops at 100, and above 60 the button is disabled again.
+                g.Parameterku1.ProgressBar1.Value = 60
+                g.Button3.PerformClick()
+                g.Button3.PerformClick()
+                Assert.Equal(100, g.Parameterku1.ProgressBar1.Value)
                 Wait(Function() Not g.Button3.Enabled)
             End Sub)
     End Sub
