@@ -1,21 +1,21 @@
 Public Class ikanku
-    Public a As Integer = 0
+    Public index As Integer = 0
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
     End Sub
     Sub gantiikan(b As Integer)
         ' / divides as Double, so only b = 2, 4 or 6 selects image 0, 1 or 2; any other b keeps
-        ' the previous a.
+        ' the previous index.
         If (b / 2) = 1 Then
-            a = 0
+            index = 0
         End If
         If (b / 2) = 2 Then
-            a = 1
+            index = 1
         End If
         If (b / 2) = 3 Then
-            a = 2
+            index = 2
 
         End If
-        PictureBox1.BackgroundImage = ImageList1.Images(a)
+        PictureBox1.BackgroundImage = ImageList1.Images(index)
         PictureBox1.Refresh()
     End Sub
 End Class

@@ -1,12 +1,12 @@
 Public Class latarku
-    Public a As Int32
+    Public divisor As Int32
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Call gantilatar()
     End Sub
     Public Sub tambahexp()
-        ' The field a divides the gain. Level 1 adds 20 per feed, so five feeds level up. Level 3
-        ' sets a to 2, so each feed adds 10.
-        Expku1.ProgressBar1.Value = Math.Min(100, CInt(Expku1.ProgressBar1.Value + 20 / a))
+        ' Level 1 divides by 1 and adds 20 per feed, so five feeds level up. Level 3 sets divisor
+        ' to 2, so each feed adds 10.
+        Expku1.ProgressBar1.Value = Math.Min(100, CInt(Expku1.ProgressBar1.Value + 20 / divisor))
         If Expku1.ProgressBar1.Value = 100 Then
             ' The string plus a number adds numerically, so "1" becomes 2. This fires
             ' Label3_TextChanged, which applies the new level.
@@ -47,7 +47,7 @@ Public Class latarku
         If Parameterku1.ProgressBar1.Value > 60 Then
             Button3.Enabled = False
         End If
-        If Parameterku1.a = 1 Then
+        If Parameterku1.empty = 1 Then
             Timer1.Enabled = False
             Timer1.Stop()
             Dim Count = Me.Controls.OfType(Of hatiku).Count
@@ -62,7 +62,7 @@ Public Class latarku
                     Timer2.Enabled = True
                     Parameterku1.start()
                     ' This clears the loss flag so the next tick does not end the game again.
-                    Parameterku1.a = 0
+                    Parameterku1.empty = 0
                 Else
                     MessageBox.Show("YOU LOSE", "GAME OVER", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
                     Call gantilatar()
@@ -74,7 +74,6 @@ Public Class latarku
             End If
         End If
         Dim n As New Random
-        ' This local a hides the field a used as the experience divisor.
         Dim a As Int32
         a = n.Next(1000)
         If a = 1 Then
@@ -93,10 +92,10 @@ Public Class latarku
 
     Private Sub Label3_TextChanged(sender As Object, e As EventArgs) Handles Label3.TextChanged
         If Label3.Text = 1 Then
-            a = 1
+            divisor = 1
         ElseIf Label3.Text Mod 2 = 1 Then
             ' Even levels keep the divisor from the level before.
-            a = Label3.Text - 1
+            divisor = Label3.Text - 1
         End If
         Ikanku1.gantiikan(Label3.Text)
         ' Intervals shrink as the level rises. Level 4 gives 25.

@@ -1,12 +1,12 @@
 Public Class parameterku
-    Public a As Integer = 0
+    Public empty As Integer = 0
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' At zero, flag emptiness in a instead of decrementing.
+        ' At zero, flag emptiness in empty instead of decrementing.
         If ProgressBar1.Value > 0 Then
             kurang()
         Else
-            a = 1
+            empty = 1
         End If
     End Sub
     Public Sub kurang()

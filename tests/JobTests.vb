@@ -73,10 +73,10 @@ Public Class JobTests
     Sub LevelUp_DivisorOnOddLevels_FishAt2_4_6_FasterTimers()
         Run(Sub()
                 Dim g = StartGame()
-                ' Level, divisor a, fish image, both timers' interval.
+                ' Level, divisor, fish image, both timers' interval.
                 For Each l In {({2, 1, 0, 50}), ({3, 2, 0, 33}), ({4, 2, 1, 25}), ({5, 4, 1, 20}), ({6, 4, 2, 17}), ({7, 6, 2, 14})}
                     LevelTo(g, l(0))
-                    Assert.Equal({l(1), l(2), l(3), l(3)}, {g.a, g.Ikanku1.a, g.Timer1.Interval, g.Parameterku1.Timer1.Interval})
+                    Assert.Equal({l(1), l(2), l(3), l(3)}, {g.divisor, g.Ikanku1.index, g.Timer1.Interval, g.Parameterku1.Timer1.Interval})
                 Next
             End Sub)
     End Sub
