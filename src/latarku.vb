@@ -50,8 +50,7 @@ Public Class latarku
         If Parameterku1.empty = 1 Then
             Timer1.Enabled = False
             Timer1.Stop()
-            Dim Count = Me.Controls.OfType(Of hatiku).Count
-            If Count = 1 Then
+            If Me.Controls.OfType(Of hatiku).Count = 1 Then
                 Timer1.Enabled = False
                 Timer2.Enabled = False
                 Parameterku1.stopa()
@@ -74,9 +73,7 @@ Public Class latarku
             End If
         End If
         Dim n As New Random
-        Dim a As Int32
-        a = n.Next(1000)
-        If a = 1 Then
+        If n.Next(1000) = 1 Then
             Dim B As New Bonus
             With B
                 .Left = n.Next(500)
@@ -118,9 +115,8 @@ Public Class latarku
     End Sub
 
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
-        Dim Counte = Me.Controls.OfType(Of Bonus).Count
         ' This walks backwards so that removing a bonus does not shift the ones still to visit.
-        For i = Counte - 1 To 0 Step -1
+        For i = Me.Controls.OfType(Of Bonus).Count - 1 To 0 Step -1
             With Me.Controls.OfType(Of Bonus).ElementAt(i)
                 .Top += 10
             End With
