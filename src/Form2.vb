@@ -1,6 +1,6 @@
 ''' <summary>
-''' Main window; the designer pins both minimum and maximum size to 800 by 600, so it cannot be
-''' resized.
+''' A form that nothing opens; Form1 is the main window. The designer pins both minimum and
+''' maximum size to 800 by 600, so it cannot be resized.
 ''' </summary>
 Public Class Form2
 
