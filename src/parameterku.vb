@@ -2,7 +2,7 @@ Public Class parameterku
     Public empty As Integer = 0
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' At zero, flag emptiness in empty instead of decrementing.
+        ' At zero, set the empty flag instead of decrementing.
         If ProgressBar1.Value > 0 Then
             kurang()
         Else
